@@ -42,7 +42,18 @@ Public Class ExampleLibraryTests
         Return Convert.ToSingle(Find(plugin, "floatbox" & number).Text)
     End Function
 
+    Private Shared Sub Press(ByVal plugin As Control, ByVal button As String)
+        CType(Find(plugin, button), Button).PerformClick()
+    End Sub
+
     Private Shared ReadOnly Bounds As Single() = {-1.5, 2.25, -3.75, 4.5, -5.25, 6.75, 0.125, 0.875, 0.25, 0.5}
+
+    <Fact>
+    Public Sub IdentifiesItselfToTheHostAndNamesItsTab()
+        Dim plugin As entity.EntityPlugin = Start(AddMap(0, Bounds))
+        Assert.Equal({"Model Resizer", "Plugin Authors", "mode"}, {plugin.PluginName, plugin.Author, plugin.tagtype})
+        Assert.Equal("Model Resizer", Find(plugin, "TabPage1").Text)
+    End Sub
 
     <Fact>
     Public Sub RunFillsTheTenBoxesFromTheSelectedTagOfTheGivenMap()
@@ -51,6 +62,49 @@ Public Class ExampleLibraryTests
         For i = 0 To 9
             Assert.Equal(Bounds(i), Box(plugin, i + 1))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub MultiplyScalesOnlyTheTickedBoxes()
+        Dim plugin = Start(AddMap(&H40, Bounds))
+        CType(Find(plugin, "ischecked2"), CheckBox).Checked = False
+        Find(plugin, "newInteger").Text = "4"
+        Press(plugin, "Button1")
+        For i = 0 To 9
+            Assert.Equal(If(i < 6 AndAlso i <> 1, Bounds(i) * 4, Bounds(i)), Box(plugin, i + 1))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DivideScalesOnlyTheTickedBoxes()
+        Dim plugin = Start(AddMap(&H40, Bounds))
+        Find(plugin, "newInteger").Text = "4"
+        Press(plugin, "Button2")
+        For i = 0 To 9
+            Assert.Equal(If(i < 6, Bounds(i) / 4, Bounds(i)), Box(plugin, i + 1))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SaveChangesWritesTheTenBoxesIntoTheMapFile()
+        Dim plugin = Start(AddMap(&H40, Bounds))
+        Dim expected = File.ReadAllBytes(paths(0))
+        For i = 0 To 9
+            Find(plugin, "floatbox" & (i + 1)).Text = CStr(Bounds(9 - i))
+            BitConverter.GetBytes(Bounds(9 - i)).CopyTo(expected, &H40 + &H84 + 4 * i)
+        Next
+        Press(plugin, "Button3")
+        Assert.Equal(expected, File.ReadAllBytes(paths(0)))
+    End Sub
+
+    <Fact>
+    Public Sub SaveChangesWithAnEmptyBoxThrowsAndLeavesTheFileAsItWas()
+        Dim plugin = Start(AddMap(&H40, Bounds))
+        Dim before = File.ReadAllBytes(paths(0))
+        Find(plugin, "floatbox1").Text = "2"
+        Find(plugin, "floatbox10").Text = ""
+        Assert.Throws(Of FormatException)(Sub() Press(plugin, "Button3"))
+        Assert.Equal(before, File.ReadAllBytes(paths(0)))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
