@@ -25,7 +25,7 @@ Partial Public Class ExampleLibrary
     Friend WithEvents floatbox2 As System.Windows.Forms.TextBox
     Friend WithEvents floatbox1 As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents newInteger As System.Windows.Forms.TextBox
+    Friend WithEvents factorbox As System.Windows.Forms.TextBox
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -58,7 +58,7 @@ Partial Public Class ExampleLibrary
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.newInteger = New System.Windows.Forms.TextBox()
+        Me.factorbox = New System.Windows.Forms.TextBox()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -303,7 +303,7 @@ Partial Public Class ExampleLibrary
         '
         Me.GroupBox3.Controls.Add(Me.Button2)
         Me.GroupBox3.Controls.Add(Me.Button1)
-        Me.GroupBox3.Controls.Add(Me.newInteger)
+        Me.GroupBox3.Controls.Add(Me.factorbox)
         Me.GroupBox3.Location = New System.Drawing.Point(6, 290)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(238, 81)
@@ -329,13 +329,13 @@ Partial Public Class ExampleLibrary
         Me.Button1.Text = "Multiply"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'newInteger
+        'factorbox
         '
-        Me.newInteger.Location = New System.Drawing.Point(39, 19)
-        Me.newInteger.Name = "newInteger"
-        Me.newInteger.Size = New System.Drawing.Size(156, 20)
-        Me.newInteger.TabIndex = 2
-        Me.newInteger.Text = "1"
+        Me.factorbox.Location = New System.Drawing.Point(39, 19)
+        Me.factorbox.Name = "factorbox"
+        Me.factorbox.Size = New System.Drawing.Size(156, 20)
+        Me.factorbox.TabIndex = 2
+        Me.factorbox.Text = "1"
         '
         'TabControl1
         '

@@ -92,34 +92,34 @@ Partial Public Class ExampleLibrary
             ' The factor is parsed again for every ticked box and may be any Single, such as 0.5.
             ' A factor of 0 gives Infinity, or NaN for a value of 0, instead of an exception.
             ' Button3 saves that result as it stands.
-            floatbox1.Text = Convert.ToSingle(floatbox1.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox1.Text = Convert.ToSingle(floatbox1.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked2.Checked = True Then
-            floatbox2.Text = Convert.ToSingle(floatbox2.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox2.Text = Convert.ToSingle(floatbox2.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked3.Checked = True Then
-            floatbox3.Text = Convert.ToSingle(floatbox3.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox3.Text = Convert.ToSingle(floatbox3.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked4.Checked = True Then
-            floatbox4.Text = Convert.ToSingle(floatbox4.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox4.Text = Convert.ToSingle(floatbox4.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked5.Checked = True Then
-            floatbox5.Text = Convert.ToSingle(floatbox5.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox5.Text = Convert.ToSingle(floatbox5.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked6.Checked = True Then
-            floatbox6.Text = Convert.ToSingle(floatbox6.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox6.Text = Convert.ToSingle(floatbox6.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked7.Checked = True Then
-            floatbox7.Text = Convert.ToSingle(floatbox7.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox7.Text = Convert.ToSingle(floatbox7.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked8.Checked = True Then
-            floatbox8.Text = Convert.ToSingle(floatbox8.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox8.Text = Convert.ToSingle(floatbox8.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked9.Checked = True Then
-            floatbox9.Text = Convert.ToSingle(floatbox9.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox9.Text = Convert.ToSingle(floatbox9.Text) / Convert.ToSingle(factorbox.Text)
         End If
         If ischecked10.Checked = True Then
-            floatbox10.Text = Convert.ToSingle(floatbox10.Text) / Convert.ToSingle(newInteger.Text)
+            floatbox10.Text = Convert.ToSingle(floatbox10.Text) / Convert.ToSingle(factorbox.Text)
         End If
     End Sub
 
@@ -127,34 +127,34 @@ Partial Public Class ExampleLibrary
         If ischecked1.Checked = True Then
             ' Only ticked boxes change, so with factor 2 a low X of -1.5 becomes -3. By default X,
             ' Y and Z are ticked and U and V are not.
-            floatbox1.Text = Convert.ToSingle(floatbox1.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox1.Text = Convert.ToSingle(floatbox1.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked2.Checked = True Then
-            floatbox2.Text = Convert.ToSingle(floatbox2.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox2.Text = Convert.ToSingle(floatbox2.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked3.Checked = True Then
-            floatbox3.Text = Convert.ToSingle(floatbox3.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox3.Text = Convert.ToSingle(floatbox3.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked4.Checked = True Then
-            floatbox4.Text = Convert.ToSingle(floatbox4.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox4.Text = Convert.ToSingle(floatbox4.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked5.Checked = True Then
-            floatbox5.Text = Convert.ToSingle(floatbox5.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox5.Text = Convert.ToSingle(floatbox5.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked6.Checked = True Then
-            floatbox6.Text = Convert.ToSingle(floatbox6.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox6.Text = Convert.ToSingle(floatbox6.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked7.Checked = True Then
-            floatbox7.Text = Convert.ToSingle(floatbox7.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox7.Text = Convert.ToSingle(floatbox7.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked8.Checked = True Then
-            floatbox8.Text = Convert.ToSingle(floatbox8.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox8.Text = Convert.ToSingle(floatbox8.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked9.Checked = True Then
-            floatbox9.Text = Convert.ToSingle(floatbox9.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox9.Text = Convert.ToSingle(floatbox9.Text) * Convert.ToSingle(factorbox.Text)
         End If
         If ischecked10.Checked = True Then
-            floatbox10.Text = Convert.ToSingle(floatbox10.Text) * Convert.ToSingle(newInteger.Text)
+            floatbox10.Text = Convert.ToSingle(floatbox10.Text) * Convert.ToSingle(factorbox.Text)
         End If
     End Sub
 

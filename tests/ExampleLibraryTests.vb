@@ -68,7 +68,7 @@ Public Class ExampleLibraryTests
     Public Sub MultiplyScalesOnlyTheTickedBoxes()
         Dim plugin = Start(AddMap(&H40, Bounds))
         CType(Find(plugin, "ischecked2"), CheckBox).Checked = False
-        Find(plugin, "newInteger").Text = "4"
+        Find(plugin, "factorbox").Text = "4"
         Press(plugin, "Button1")
         For i = 0 To 9
             Assert.Equal(If(i < 6 AndAlso i <> 1, Bounds(i) * 4, Bounds(i)), Box(plugin, i + 1))
@@ -78,7 +78,7 @@ Public Class ExampleLibraryTests
     <Fact>
     Public Sub DivideScalesOnlyTheTickedBoxes()
         Dim plugin = Start(AddMap(&H40, Bounds))
-        Find(plugin, "newInteger").Text = "4"
+        Find(plugin, "factorbox").Text = "4"
         Press(plugin, "Button2")
         For i = 0 To 9
             Assert.Equal(If(i < 6, Bounds(i) / 4, Bounds(i)), Box(plugin, i + 1))
